@@ -1,0 +1,133 @@
+Imports Newtonsoft.Json
+
+''' <summary>
+''' Request to the device. Defaults are a read of one parameter from position 0. Datos stays Nothing
+''' until a value is added.
+''' </summary>
+Public Class MensajePeticion
+
+#Region "Variables privadas"
+    Private _Comando As Comandos = Comandos.LECTURA_MFGSM
+    Private _Posicion As Integer = 0
+    Private _Numparametros As Integer = 1
+    Private _Datos As String()
+    Private _Checksum As Integer = &HFF 'FF
+    Private _ChecksumHEX As String
+
+#End Region
+
+
+#Region "Propiedades    "
+
+    Public Property Comando() As Comandos
+        Get
+            Return _Comando
+        End Get
+        Set(value As Comandos)
+            _Comando = value
+        End Set
+    End Property
+
+    Public Property PosicionInicio() As Integer
+        Get
+            Return _Posicion
+        End Get
+        Set(value As Integer)
+            _Posicion = value
+        End Set
+    End Property
+
+
+    Public Property NumParametros() As Integer
+        Get
+            Return _Numparametros
+        End Get
+        Set(value As Integer)
+            _Numparametros = value
+        End Set
+    End Property
+
+    Public Property Datos() As String()
+        Get
+            Return _Datos
+        End Get
+        Set(value As String())
+            _Datos = value
+        End Set
+    End Property
+
+    Public Property Checksum() As Integer
+        Get
+            CalcularChecksum()
+            Return _Checksum
+        End Get
+        Set(value As Integer)
+            _Checksum = value
+        End Set
+    End Property
+
+    Public Function ChecksumHEX() As String
+        Try
+            CalcularChecksum()
+
+            Return "FF"
+        Catch ex As Exception
+            Return "00"
+        End Try
+
+    End Function
+
+#End Region
+
+#Region "Funciones publicas"
+
+    Public Function AddDato(dato As String) As Boolean
+        Try
+            ' An empty message holds Nothing, not a zero-length array, so the first value needs
+            ' its own one-slot allocation.
+            If _Datos Is Nothing Then
+                ReDim _Datos(0)
+                _Datos(0) = dato
+            Else
+                ' Setting the upper bound to Length grows the array by one and keeps existing
+                ' values. With 2 items the bound becomes 2, and the new value goes to index 2.
+                ReDim Preserve _Datos(_Datos.Length)
+                _Datos(_Datos.Length - 1) = dato
+            End If
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    Public Function LimpiarDatos() As Boolean
+        Try
+            ' Datos goes back to Nothing, so readers must handle Nothing.
+            _Datos = Nothing
+            Return True
+        Catch ex As Exception
+            _Datos = Nothing
+            Return False
+        End Try
+    End Function
+
+
+#End Region
+
+#Region "Funciones privadas"
+
+    Private Sub CalcularChecksum()
+        _Checksum = &H100
+    End Sub
+
+    Public Function ToJSONString() As String
+        Try
+            ' Any serialization error gives an empty string instead of an exception.
+            Return JsonConvert.SerializeObject(Me)
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+#End Region
+End Class
