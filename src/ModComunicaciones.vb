@@ -5,7 +5,6 @@ Module ModComunicaciones
     Public Const MAX_REINTENTOS As Byte = 3
     Public Const MAX_RETARDO_COMUNICACIONES As Integer = 4000
 
-    Public mvarTipoConexionGPRS As Byte
 
     Public Sub RellenarComboComs(ByRef combcoms As ComboBox)
         Dim Port As String
@@ -122,6 +121,7 @@ Module ModComunicaciones
             If Resp.StartsWith("{") And Resp.EndsWith("}") Then
                 If Not VerificarChecksumTramaJson(Resp) Then
                     Console.WriteLine("Error de checksum")
+                    Resp = ""
                 Else
                     Exit For
                 End If

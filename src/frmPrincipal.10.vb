@@ -9,7 +9,6 @@ Imports System.Net.Sockets
 Partial Public Class frmPrincipal
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Public Const NomApp As String = "WELDETOR05"
 
 
 #Region "COMUNICACIONES RED GPRS/GSM"
@@ -105,7 +104,7 @@ Partial Public Class frmPrincipal
 
                 btnConectarPasarelaGPRS.Tag = "STOP"
 
-                mvarTipoConexionGPRS = TipoConexionGRPS.ConexionCliente
+                mvarTipoConexionGPRS = TipoConexion.CONEXION_CLIENTE_GPRS
 
                 pboxEstadoConexionGPRS.BackgroundImage = My.Resources.verde
 

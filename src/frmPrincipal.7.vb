@@ -419,7 +419,7 @@ Partial Public Class frmPrincipal
                             Respuesta2.NumParametros = Peticion.NumParametros Then
                             'Añadimos los datos a la colección
                             For j As Integer = 0 To Peticion.NumParametros - 1
-                                listadatos.Add(Respuesta2.Datos.Item(j))
+                                listadatos.Add(Respuesta2.Datos(j))
                             Next
                         Else
                             numerrores = numerrores + Peticion.NumParametros

@@ -416,12 +416,9 @@ Partial Public Class frmPrincipal
         Try
             mvarProcesoCancelado = True
             tmrConexionGPRS.Enabled = False
-            ' CerrarServidor is only called once a station has passed the key check and
-            ' ClienteGPRSActual has been set.
-            If ClienteGPRSActual IsNot Nothing Then
-                ServidorGPRS.CerrarServidor()
-                ClienteGPRSActual = Nothing
-            End If
+            ' The server is closed whether or not a station has passed the key check.
+            If ServidorGPRS IsNot Nothing Then ServidorGPRS.CerrarServidor()
+            ClienteGPRSActual = Nothing
             ' Assigning Nothing to a WithEvents field unhooks its handlers, so events from the old
             ' server no longer reach this form. The next start creates a new server.
             ServidorGPRS = Nothing
@@ -442,7 +439,7 @@ Partial Public Class frmPrincipal
 
             ' The gateway client is also disconnected if connected, and its button and label go
             ' back to the start state.
-            If ClienteGPRS.EstoyConectadoServidoTCPIP Then ClienteGPRS.Desconectar()
+            If ClienteGPRS IsNot Nothing AndAlso ClienteGPRS.EstoyConectadoServidoTCPIP Then ClienteGPRS.Desconectar()
             btnConectarPasarelaGPRS.Tag = "START"
             nudServerPort.Enabled = True
             btnConectarPasarelaGPRS.Text = cadRecursos(182)
