@@ -46,6 +46,56 @@ Public Class Programa
         If Not listo.WaitOne(60000) Then Throw New TimeoutException("frmPrincipal no se ha mostrado")
     End Sub
 
+    ' Carpeta raíz del repositorio (las pruebas corren en tests/WELDETOR.Tests/bin/Debug/net48).
+    Public Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
+    Private Shared ReadOnly Procesos As New List(Of Diagnostics.Process)
+    Private Shared mvarWeb As Diagnostics.Process
+
+    ''' <summary>Arranca un stand-in de stubs/ (mono stubs/NOMBRE/bin/Debug/net48/NOMBRE.exe args); se cierra al acabar.</summary>
+    Public Shared Function Arrancar(nombre As String, ParamArray args() As String) As Diagnostics.Process
+        Dim exe As String = Path.Combine(Raiz, "stubs", nombre, "bin", "Debug", "net48", nombre & ".exe")
+        Dim info As New Diagnostics.ProcessStartInfo("mono", """" & exe & """ " & String.Join(" ", args.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False, .WorkingDirectory = Raiz}
+        info.EnvironmentVariables.Remove("LD_PRELOAD")
+        Dim p As Diagnostics.Process = Diagnostics.Process.Start(info)
+        SyncLock Procesos
+            If Procesos.Count = 0 Then AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Procesos.ForEach(Sub(x) Parar(x))
+            Procesos.Add(p)
+        End SyncLock
+        Return p
+    End Function
+
+    Public Shared Sub Parar(p As Diagnostics.Process)
+        Try
+            If Not p.HasExited Then p.Kill() : p.WaitForExit(5000)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' (Re)arranca el stand-in web en el puerto de http_proxy (tests/run.sh lo fija), sirviendo la
+    ''' carpeta dada (por defecto stubs/Web/www).
+    ''' </summary>
+    Public Shared Sub IniciarWeb(Optional carpeta As String = Nothing)
+        If mvarWeb IsNot Nothing Then Parar(mvarWeb)
+        Dim puerto As Integer = New Uri(Environment.GetEnvironmentVariable("http_proxy")).Port
+        mvarWeb = Arrancar("Web", CStr(puerto), If(carpeta, Path.Combine(Raiz, "stubs", "Web", "www")))
+        EsperarPuerto(puerto)
+    End Sub
+
+    ''' <summary>Espera a que algo escuche en 127.0.0.1:puerto.</summary>
+    Public Shared Sub EsperarPuerto(puerto As Integer)
+        For i As Integer = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", puerto)
+                    Return
+                End Using
+            Catch ex As Exception
+                Thread.Sleep(100)
+            End Try
+        Next
+        Throw New TimeoutException("Nada escucha en el puerto " & puerto)
+    End Sub
+
     ''' <summary>Ejecuta la acción en el hilo de la interfaz y espera a que acabe.</summary>
     Public Shared Sub Ui(accion As Action)
         Form.Invoke(accion)
