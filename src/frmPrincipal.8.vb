@@ -440,12 +440,14 @@ Partial Public Class frmPrincipal
             ' The gateway client is also disconnected if connected, and its button and label go
             ' back to the start state.
             If ClienteGPRS IsNot Nothing AndAlso ClienteGPRS.EstoyConectadoServidoTCPIP Then ClienteGPRS.Desconectar()
+            ClienteGPRS = Nothing
             btnConectarPasarelaGPRS.Tag = "START"
             nudServerPort.Enabled = True
             btnConectarPasarelaGPRS.Text = cadRecursos(182)
             lblEstadoConexion.Text = cadRecursos(183)
             btnConectarPasarelaGPRS.Enabled = True
 
+            HabilitarBotones(True)
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception

@@ -16,6 +16,7 @@ Module modDDNS
         Dim reader As New StreamReader(myResp.GetResponseStream())
 
         ipExterna = reader.ReadToEnd()
+        myResp.Close()
 
         If ValidarIP(ipExterna) Then
             Return ipExterna
@@ -25,6 +26,7 @@ Module modDDNS
             myResp = DirectCast(myReq.GetResponse(), HttpWebResponse)
             reader = New StreamReader(myResp.GetResponseStream())
             ipExterna = reader.ReadToEnd()
+            myResp.Close()
 
             If ValidarIP(ipExterna) Then
                 Return ipExterna
@@ -34,6 +36,7 @@ Module modDDNS
                 myResp = DirectCast(myReq.GetResponse(), HttpWebResponse)
                 reader = New StreamReader(myResp.GetResponseStream())
                 ipExterna = reader.ReadToEnd()
+                myResp.Close()
 
                 If ValidarIP(ipExterna) Then
                     Return ipExterna

@@ -167,7 +167,7 @@ Public Class Programa
                 End SyncLock
                 f.DialogResult = respuesta
             ElseIf tipo = "DialogForm" AndAlso f.Visible Then
-                Dim nombre As ComboBox = f.Controls.OfType(Of ComboBox).FirstOrDefault()
+                Dim nombre As ComboBox = f.Controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                 Dim ruta As String = Nothing
                 SyncLock Bloqueo
                     If Ficheros.Count > 0 Then ruta = Ficheros.Dequeue()
