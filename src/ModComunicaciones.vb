@@ -135,7 +135,7 @@ Err_comm:
         Console.WriteLine("Error: " & Err.Number & " ==> " & Err.Description)
 
         If Err.Number = 5 Then
-            frmPrincipal.mvarProcesoCancelado = True
+            If Not TypeOf Err.GetException() Is TimeoutException Then frmPrincipal.mvarProcesoCancelado = True
             Resume Next
         End If
 

@@ -757,7 +757,7 @@ Partial Public Class frmPrincipal
                 ' A substring match: the first item whose text contains the device value is the
                 ' one acted on.
                 If InStr(Me.cmbZonaHoraria.Items.Item(i).ToString, Lista.Item(idx)) > 0 Then
-                    cmbZonaHoraria.SelectedIndex = i + 1
+                    cmbZonaHoraria.SelectedIndex = i
                     Exit For
                 End If
             Next

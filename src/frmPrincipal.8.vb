@@ -174,6 +174,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub InicializarCombosHorarios()
+        cmbZonaHoraria.Items.Clear()
         cmbZonaHoraria.Items.Add("(GMT-11:00) Isla Midway,Samoa")
         cmbZonaHoraria.Items.Add("(GMT-10:00) Hawai")
         cmbZonaHoraria.Items.Add("(GMT-09:00) Alaska")
