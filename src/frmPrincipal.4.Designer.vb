@@ -312,7 +312,7 @@ Partial Class frmPrincipal
         Me.pnlEmail.StyleMouseOver.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.pnlEmail.TabIndex = 13
         Me.pnlEmail.Text = "  ENVIAR CONFIGURACIÓN A DESTINATARIO  "
-        Me.pnlEmail.Visible = False
+        Me.pnlEmail.Visible = True
         '
         'btnEnviarConfigXemail
         '

@@ -45,7 +45,7 @@ Partial Class frmPrincipal
         Me.lnkComprobarUltimaVersionPrograma.TabIndex = 31
         Me.lnkComprobarUltimaVersionPrograma.TabStop = True
         Me.lnkComprobarUltimaVersionPrograma.Text = "Comprobar actualizaciones"
-        Me.lnkComprobarUltimaVersionPrograma.Visible = False
+        Me.lnkComprobarUltimaVersionPrograma.Visible = True
         '
         'GroupPanel3
         '
