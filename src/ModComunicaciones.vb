@@ -135,7 +135,7 @@ Err_comm:
         Console.WriteLine("Error: " & Err.Number & " ==> " & Err.Description)
 
         If Err.Number = 5 Then
-            If Not TypeOf Err.GetException() Is TimeoutException Then frmPrincipal.mvarProcesoCancelado = True
+            frmPrincipal.mvarProcesoCancelado = True
             Resume Next
         End If
 

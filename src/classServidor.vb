@@ -5,7 +5,8 @@
 ''' </summary>
 Public Class classServidor
 
-    ' Los dos eventos se lanzan desde los hilos del servidor, no desde el de la interfaz.
+    ' NuevaConexion se lanza desde el hilo del servidor; ConexionTerminada, en el hilo que llamó a
+    ' Escuchar (el del formulario).
     Public Event NuevaConexion(IDTerminal As Net.IPEndPoint)
     Public Event ConexionTerminada()
 
@@ -20,6 +21,7 @@ Public Class classServidor
     Private m_tramas As New Collections.Concurrent.BlockingCollection(Of String)
     ' Marca el cierre pedido desde el programa, que no debe avisar con ConexionTerminada.
     Private m_cerrando As Boolean
+    Private m_contexto As Threading.SynchronizationContext
 
     Public Sub New(ip As String, puerto As Integer)
         m_ip = ip
@@ -33,6 +35,7 @@ Public Class classServidor
     Public Sub Escuchar()
         m_servidor = New Net.Sockets.TcpListener(Net.IPAddress.Parse(m_ip), m_puerto)
         m_servidor.Start()
+        m_contexto = Threading.SynchronizationContext.Current
         Dim hilo As New Threading.Thread(AddressOf EsperarEstacion)
         hilo.IsBackground = True
         hilo.Start()
@@ -73,7 +76,7 @@ Public Class classServidor
         End Try
         ' La estación ya no está: se avisa sólo si el cierre no lo pidió el programa.
         EstoyConectado = False
-        If Not m_cerrando Then RaiseEvent ConexionTerminada()
+        If Not m_cerrando Then m_contexto.Post(Sub(estado) RaiseEvent ConexionTerminada(), Nothing)
     End Sub
 
     ''' <summary>

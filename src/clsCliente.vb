@@ -75,6 +75,7 @@ Public Class clsCliente
         ' La pasarela ha cerrado el enlace: se avisa sólo si no lo cerró el programa.
         EstoyConectadoServidoTCPIP = False
         EstoyConectadoGPRS = False
+        If Not m_desconectando Then m_cliente.Close()
         If Not m_desconectando Then RaiseEvent ConexionTerminada()
     End Sub
 

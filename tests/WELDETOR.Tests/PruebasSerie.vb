@@ -194,16 +194,17 @@ Public Class PruebasSerie
                     End Sub)
         Programa.Pulsar("btnLeerSerialJSON")
         Assert.Equal({cadRecursos(242), cadRecursos(161)}, Programa.MensajesVistos())
-        ' Una estación que no contesta y otra cuyas respuestas no pasan el checksum: se cuentan los
-        ' 120 parámetros no leídos y el formulario se queda como estaba.
-        For Each opcion As String In {"--mudo", "--chkmal"}
-            mvarLinea.Estacion(NuevaTabla(), opcion)
+        ' Una estación que no contesta: el tiempo agotado de la línea cancela la lectura tras el
+        ' primer bloque. Otra cuyas respuestas no pasan el checksum: se cuentan los 120 parámetros
+        ' no leídos. En los dos casos el formulario se queda como estaba.
+        For Each caso As String() In {({"--mudo", cadRecursos(162)}), ({"--chkmal", cadRecursos(163) & 120})}
+            mvarLinea.Estacion(NuevaTabla(), caso(0))
             Elegir(30)
             Programa.Ui(Sub() Programa.Llamar("RellenarFormularioconLista", NuevaTabla().ToList()))
             Dim antes As List(Of String) = ListaDelFormulario()
             Programa.Limpiar()
             Programa.Pulsar("btnLeerSerialJSON")
-            Assert.Equal({cadRecursos(163) & 120}, Programa.MensajesVistos())
+            Assert.Equal({caso(1)}, Programa.MensajesVistos())
             Assert.Equal(antes, ListaDelFormulario())
         Next
     End Sub
