@@ -125,6 +125,8 @@ Module ModComunicaciones
                 Else
                     Exit For
                 End If
+            Else
+                Resp = ""
             End If
 
             Application.DoEvents()

@@ -55,8 +55,8 @@ Partial Public Class frmPrincipal
             Me.cmbMesAtrasoHora.Items.Clear()
             ' Both month lists get the same 13 entries, resources 116 to 128, in the same order.
             ' The same SelectedIndex therefore names the same entry in either combo.
-            Me.cmbMesAdelantoHora.Items.AddRange(New Object() {cadRecursos(116), cadRecursos(117), cadRecursos(118), cadRecursos(ULTIMO_PARAMETRO), cadRecursos(120), cadRecursos(121), cadRecursos(122), cadRecursos(123), cadRecursos(124), cadRecursos(125), cadRecursos(126), cadRecursos(127), cadRecursos(128)})
-            Me.cmbMesAtrasoHora.Items.AddRange(New Object() {cadRecursos(116), cadRecursos(117), cadRecursos(118), cadRecursos(ULTIMO_PARAMETRO), cadRecursos(120), cadRecursos(121), cadRecursos(122), cadRecursos(123), cadRecursos(124), cadRecursos(125), cadRecursos(126), cadRecursos(127), cadRecursos(128)})
+            Me.cmbMesAdelantoHora.Items.AddRange(New Object() {cadRecursos(116), cadRecursos(117), cadRecursos(118), cadRecursos(119), cadRecursos(120), cadRecursos(121), cadRecursos(122), cadRecursos(123), cadRecursos(124), cadRecursos(125), cadRecursos(126), cadRecursos(127), cadRecursos(128)})
+            Me.cmbMesAtrasoHora.Items.AddRange(New Object() {cadRecursos(116), cadRecursos(117), cadRecursos(118), cadRecursos(119), cadRecursos(120), cadRecursos(121), cadRecursos(122), cadRecursos(123), cadRecursos(124), cadRecursos(125), cadRecursos(126), cadRecursos(127), cadRecursos(128)})
             'Mensajes
 
             InicializarCombosHorarios()

@@ -457,6 +457,8 @@ Partial Public Class frmPrincipal
             If cmbZonaHoraria.SelectedIndex >= 0 Then
                 valor = Mid(cmbZonaHoraria.SelectedItem, 5, 6)
                 Lista.Add(valor)
+            Else
+                Lista.Add("NULL")
             End If
 
 

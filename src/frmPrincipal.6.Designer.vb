@@ -426,7 +426,7 @@ Partial Class frmPrincipal
         Me.nudServerPort.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
         Me.Resaltador.SetHighlightOnFocus(Me.nudServerPort, True)
         Me.nudServerPort.Location = New System.Drawing.Point(64, 55)
-        Me.nudServerPort.MaxValue = 999999
+        Me.nudServerPort.MaxValue = 65535
         Me.nudServerPort.MinValue = 0
         Me.nudServerPort.Name = "nudServerPort"
         Me.nudServerPort.ShowUpDown = True
@@ -582,7 +582,7 @@ Partial Class frmPrincipal
         '
         Me.RegularExpressionValidator1.ErrorMessage = "Inserte un PIN de 4 dígitos"
         Me.RegularExpressionValidator1.HighlightColor = DevComponents.DotNetBar.Validator.eHighlightColor.Red
-        Me.RegularExpressionValidator1.ValidationExpression = "\d{4}$"
+        Me.RegularExpressionValidator1.ValidationExpression = "^\d{4}$"
         '
         'RequiredFieldValidator2
         '

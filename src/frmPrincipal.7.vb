@@ -265,6 +265,7 @@ Partial Public Class frmPrincipal
                     HabilitarBotones(True)
                     MsgBox(cadRecursos(158), MsgBoxStyle.Information, "")
                     Me.Cursor = Cursors.Default
+                    DesconectarCom()
                     Return True
                 End If
 
@@ -318,8 +319,7 @@ Partial Public Class frmPrincipal
 
             HabilitarBotones(True)
 
-            ' The port is closed here and in the Catch. The cancel path returns without closing
-            ' it.
+            ' The port is closed here, in the cancel path and in the Catch.
             DesconectarCom()
 
             Me.Cursor = Cursors.Default
@@ -334,9 +334,9 @@ Partial Public Class frmPrincipal
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             HabilitarBotones(True)
-            ' Any exception restores the cursor and buttons and reports failure through the return
-            ' value only, with no message.
+            ' Any exception restores the cursor and buttons, shows the error and reports failure.
             DesconectarCom()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, cadRecursos(129))
             Return False
         End Try
     End Function
@@ -387,6 +387,7 @@ Partial Public Class frmPrincipal
                 If mvarProcesoCancelado = True Then
                     HabilitarBotones(True)
                     MsgBox(cadRecursos(162), MsgBoxStyle.Information, "")
+                    If Conexion = TipoConexion.CONEXION_SERIAL Then DesconectarCom()
                     Return True
                 End If
 

@@ -113,7 +113,7 @@ Partial Public Class frmPrincipal
                 ' example "ID/12".
                 txtSubject.Text = txtIdentificadorBaliza.Text & "/" & nudNumeroEstacion.Value
                 Smtp_Server.UseDefaultCredentials = False
-                Smtp_Server.Credentials = New Net.NetworkCredential("cuenta.envio@correo.example", "SMTP_PASSWORD_PLACEHOLDER")
+                Smtp_Server.Credentials = New Net.NetworkCredential("cuenta.envio@correo.example", My.Settings.ClaveSMTP)
                 Smtp_Server.Port = nudPuertoSMTP.Value
                 Smtp_Server.EnableSsl = True
                 Smtp_Server.Host = "smtp.gmail.com"
@@ -152,6 +152,8 @@ Partial Public Class frmPrincipal
             End If
 
         Catch ex As Exception
+            btnEnviarConfigXemail.Tag = "SEND"
+            btnEnviarConfigXemail.Text = "Enviar Email"
             MsgBox("Error al enviar el correo electrónico: " & ex.Message)
         End Try
 

@@ -50,13 +50,15 @@ Partial Public Class frmPrincipal
                 Else
                     MsgBox(cadRecursos(185), MsgBoxStyle.Critical, cadRecursos(185))
                     HabilitarBotones(True)
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
             Else
-                HabilitarBotones(True)
                 ' With no reply the user may still go on. The reads then fetch whatever the buffer
                 ' already holds; the checksum below is the only guard on it.
                 If MsgBox(cadRecursos(186), MsgBoxStyle.YesNo, cadRecursos(130)) = MsgBoxResult.No Then
+                    HabilitarBotones(True)
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
             End If
@@ -157,6 +159,7 @@ Partial Public Class frmPrincipal
                 CRC = CRC Xor CByte(vmFichero.Item(vmposicion))
             Next
             If CRC <> CDbl(vmFichero.Item(vmFichero.Count - 1)) Then
+                Me.Cursor = Cursors.Default
                 MsgBox(cadRecursos(191), MsgBoxStyle.Information, cadRecursos(129))
                 Exit Sub
             End If
@@ -164,11 +167,11 @@ Partial Public Class frmPrincipal
             sfdGuardarFichero.Filter = cadRecursos(192)
             sfdGuardarFichero.DefaultExt = "mfbin"
             sfdGuardarFichero.FileName = "MF12byMFGSM_" & Format(Now, "dd_MM_yy") & ".mfbin"
+            Me.Cursor = Cursors.Default
             If sfdGuardarFichero.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 ' One value per line, UTF-16. ReadAllLines in the upload detects this from the
                 ' byte-order mark.
                 System.IO.File.WriteAllLines(sfdGuardarFichero.FileName, vmFichero, Encoding.Unicode)
-                Me.Cursor = Cursors.Default
                 MsgBox(cadRecursos(193), MsgBoxStyle.Information, "")
             End If
 
@@ -623,6 +626,7 @@ Partial Public Class frmPrincipal
                 CierreConexionGPRS()
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox("Error" + ex.Message)
         End Try
     End Sub

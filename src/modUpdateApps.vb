@@ -23,6 +23,7 @@ Module modUpdateApps
             Console.WriteLine(DirectCast(response, System.Net.HttpWebResponse).StatusDescription)
             If Not Trim(DirectCast(response, System.Net.HttpWebResponse).StatusDescription) = "OK" Then
                 MsgBox(cadRecursos(244), MsgBoxStyle.Information, "")
+                response.Close()
                 Return ""
             End If
             ' Get the stream containing content returned by the server.
@@ -86,12 +87,13 @@ Module modUpdateApps
             End If
 
             partes = Split(responseFromServer, STR_CHANGELOG)
-            strChangelog = Mid(partes(0), 1, InStrRev(partes(0), STR_VERSION) - 2)
+            strChangelog = Mid(partes(1), 1, InStrRev(partes(1), STR_VERSION) - 2)
 
             MsgBox(cadRecursos(247) & strVersionWeb & vbCrLf & "Changelog:" & vbCrLf & strChangelog, MsgBoxStyle.Information, "")
             Return strChangelog
 
         Catch ex As Exception
+            MsgBox(cadRecursos(244), MsgBoxStyle.Information, "")
             Return ""
         End Try
 

@@ -101,6 +101,15 @@ Namespace My
                 Me("Idioma") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SMTP_PASSWORD_PLACEHOLDER")>  _
+        Public ReadOnly Property ClaveSMTP() As String
+            Get
+                Return CType(Me("ClaveSMTP"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

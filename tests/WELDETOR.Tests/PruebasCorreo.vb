@@ -75,6 +75,14 @@ Public Class PruebasCorreo
             Assert.Equal({"Falta información"}, Programa.MensajesVistos())
             Assert.Equal("Enviar Email", TextoBoton())
 
+            ' Sin destinatario el mensaje no se puede formar: el botón vuelve a "Enviar Email".
+            Programa.Limpiar()
+            PrepararEnvio("BZ-VLC-042")
+            Programa.Ui(Sub() Programa.Ctl(Of Control)("txtDestinatarioEmail").Text = "")
+            Programa.Pulsar("btnEnviarConfigXemail")
+            Assert.StartsWith("Error al enviar el correo electrónico: ", Programa.MensajesVistos().Single())
+            Assert.Equal("Enviar Email", TextoBoton())
+
             Programa.Limpiar()
             PrepararEnvio("BZ-VLC-042")
             Programa.Pulsar("btnEnviarConfigXemail")

@@ -101,6 +101,13 @@ Public Class PruebasFicheros
             Assert.Equal(Cambios(i, 0) & "=" & Cambios(i, 1), Cambios(i, 0) & "=" & Valor(Cambios(i, 0)))
         Next
         Assert.Equal({"Fichero guardado correctamente."}, Programa.MensajesVistos())
+
+        ' Sin zona horaria elegida su sitio (117) queda en NULL, y la variación de distancia y la clave siguen en el suyo.
+        Poner("cmbZonaHoraria", "-1")
+        Dim sinZona As String = Temporal("sin-zona.mfg")
+        Programa.Ficheros.Enqueue(sinZona)
+        Programa.Pulsar("btnEscribirFichero")
+        Assert.Equal({"NULL", "75", "CC9999"}, File.ReadAllLines(sinZona).Skip(117).Select(Function(l) l.Trim()))
     End Sub
 
     <Fact>
@@ -145,7 +152,7 @@ Public Class PruebasFicheros
     <Fact>
     Public Sub ComprobarActualizacionesSinVersionNuevaNoDescarga()
         ' El programa es la 3.4.0: la misma, una anterior u otro producto no son actualización (246);
-        ' sin línea PRODUCT la información no vale (245); sin fichero (404) no dice nada.
+        ' sin línea PRODUCT la información no vale (245); sin fichero (404) no se ha podido consultar (244).
         Dim casos(,) As String = {
             {"PRODUCT: WELDETOR05", "VERSION: 3.4.0", "No hay actualizaciones disponibles."},
             {"PRODUCT: WELDETOR05", "VERSION: 3.3.9", "No hay actualizaciones disponibles."},
@@ -155,14 +162,14 @@ Public Class PruebasFicheros
         Try
             For i As Integer = 0 To casos.GetLength(0) - 1
                 Programa.Limpiar()
-                Programa.IniciarWeb(CarpetaWeb("- Cambio.", casos(i, 1), "CHANGELOG: ", casos(i, 0)))
+                Programa.IniciarWeb(CarpetaWeb(casos(i, 0), "CHANGELOG: - Cambio.", casos(i, 1)))
                 Programa.Pulsar("lnkComprobarUltimaVersionPrograma")
                 Assert.Equal({casos(i, 2)}, Programa.MensajesVistos())
             Next
             Programa.Limpiar()
             Programa.IniciarWeb(CarpetaWeb())
             Programa.Pulsar("lnkComprobarUltimaVersionPrograma")
-            Assert.Empty(Programa.MensajesVistos())
+            Assert.Equal({"No se ha podido consultar la versión disponible."}, Programa.MensajesVistos())
         Finally
             Programa.IniciarWeb()
         End Try

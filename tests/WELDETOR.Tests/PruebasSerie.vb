@@ -157,11 +157,13 @@ Public Class PruebasSerie
         Programa.Limpiar()
         PulsarYCancelar("btnLeerSerialJSON")
         Assert.Equal({cadRecursos(162)}, Programa.MensajesVistos())
+        Assert.False(Programa.Ui(Function() Programa.Form.comActivo.IsOpen))
         Assert.Equal("611000111", Texto("txtNumeroDestinatario1"))
         Programa.Ui(Sub() Ctl("txtNotas").Text = "Nota-no-escrita")
         Programa.Limpiar()
         PulsarYCancelar("btnEscribirJSON")
         Assert.Equal({cadRecursos(158)}, Programa.MensajesVistos())
+        Assert.False(Programa.Ui(Function() Programa.Form.comActivo.IsOpen))
         ' Sólo llegó el primer bloque (el número del destinatario 1), no las notas.
         Programa.Limpiar()
         Programa.Pulsar("btnLeerSerialJSON")
@@ -262,8 +264,9 @@ Public Class PruebasSerie
     End Sub
 
     <Fact>
-    Public Sub RespuestaQueTraeOtraPosicionCuentaComoError()
-        ' Una estación dentro de la prueba que contesta al bloque 30 como si fuera el 0 (una respuesta atrasada).
+    Public Sub RespuestaQueTraeOtraPosicionOSinLlavesCuentaComoError()
+        ' Una estación dentro de la prueba que contesta al bloque 30 como si fuera el 0 (una respuesta atrasada)
+        ' y al bloque 60 con una trama que no empieza por "{" y cuyo checksum no cuadra.
         mvarLinea.Parar()
         Elegir(30)
         Programa.Ui(Sub() Programa.Llamar("RellenarFormularioconLista", NuevaTabla().ToList()))
@@ -279,7 +282,11 @@ Public Class PruebasSerie
                                                    respuesta.AddDato(CStr(peticion.PosicionInicio + j))
                                                Next
                                                Dim texto As String = respuesta.ToJSONString()
-                                               escritor.Write(ModComunicaciones.ActualizarChecksumTramaJson(texto, ModComunicaciones.CheckSum(texto)) & vbCrLf)
+                                               If peticion.PosicionInicio = 60 Then
+                                                   escritor.Write(" " & ModComunicaciones.ActualizarChecksumTramaJson(texto, (ModComunicaciones.CheckSum(texto) + 1) Mod 256) & vbCrLf)
+                                               Else
+                                                   escritor.Write(ModComunicaciones.ActualizarChecksumTramaJson(texto, ModComunicaciones.CheckSum(texto)) & vbCrLf)
+                                               End If
                                            Loop
                                        End Using
                                    End Sub) With {.IsBackground = True}
@@ -293,7 +300,7 @@ Public Class PruebasSerie
             End Using
             estacion.Join(10000)
         End Try
-        Assert.Equal({cadRecursos(163) & 30}, Programa.MensajesVistos())
+        Assert.Equal({cadRecursos(163) & 60}, Programa.MensajesVistos())
         Assert.Equal(antes, ListaDelFormulario())
     End Sub
 
