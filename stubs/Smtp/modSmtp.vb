@@ -1,4 +1,4 @@
-' Stand-in for the mail server smtp.gmail.com that btnEnviarConfigXemail_Click (frmPrincipal.8.vb)
+' Stand-in for the mail server smtp.gmail.com that btnEnviarConfigXemail_Click (frmPrincipal.FicherosCorreoServidorGPRS.vb)
 ' sends through: SmtpClient with EnableSsl on the port of nudPuertoSMTP, so STARTTLS, then AUTH with
 ' the code's own account, then MAIL FROM / RCPT TO / DATA.
 ' It speaks the server side of that exchange: 220 greeting; EHLO (STARTTLS before TLS, AUTH LOGIN
