@@ -34,7 +34,7 @@ Partial Public Class frmPrincipal
         Me.BackColor = Color.FromArgb(194, 217, 247)
 
         ' The integer parts join into the title "WELDETOR05 3.4.0 4G".
-        Me.Text = "WELDETOR05 " & 3 & "." & 4 & "." & 0 & " 4G"
+        Me.Text = NomApp & " " & Version & "." & Version_menor & "." & Version_revision & " 4G"
         mvarIdioma = My.Settings.Idioma
         ' An empty saved setting falls back to "spanish", which therefore needs a matching entry
         ' in the list.

@@ -148,7 +148,7 @@ Partial Public Class frmPrincipal
         'NomApp -> Nombre de la aplicacion
         Try
 
-            Dim Changes As String = modUpdateApps.BuscarActualizaciones(UrlNewVersion, NomApp, 3, 4, 0)
+            Dim Changes As String = modUpdateApps.BuscarActualizaciones(UrlNewVersion, NomApp, Version, Version_menor, Version_revision)
 
             If Changes.Length > 0 Then
 

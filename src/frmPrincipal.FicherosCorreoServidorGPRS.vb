@@ -355,7 +355,7 @@ Partial Public Class frmPrincipal
                     CierreConexionGPRS()
                     Exit Sub
                 End If
-                mvarTipoConexionGPRS = 3
+                mvarTipoConexionGPRS = TipoConexion.CONEXION_SERVIDOR_GPRS
                 btnStartServerGPRS.Text = cadRecursos(179)
                 pboxEstadoConexionGPRS.BackgroundImage = My.Resources.Resources.verde
 

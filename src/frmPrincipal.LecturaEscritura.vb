@@ -290,9 +290,9 @@ Partial Public Class frmPrincipal
                     Peticion.AddDato(listadatos.Item(i + j))
                 Next
 
-                ' Each block waits for its own reply, up to the 4000 limit, before the next block
-                ' is built.
-                respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, conexion, 4000)
+                ' Each block waits for its own reply, up to MAX_RETARDO_COMUNICACIONES, before the
+                ' next block is built.
+                respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, conexion, MAX_RETARDO_COMUNICACIONES)
 
                 Respuesta2 = JSONtoRespuesta(respuesta)
                 If Respuesta2 IsNot Nothing Then
@@ -407,7 +407,7 @@ Partial Public Class frmPrincipal
 
                 Peticion.LimpiarDatos()
 
-                respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, Conexion, 4000)
+                respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, Conexion, MAX_RETARDO_COMUNICACIONES)
 
                 Respuesta2 = JSONtoRespuesta(respuesta)
                 If Respuesta2 IsNot Nothing Then
@@ -449,8 +449,8 @@ Partial Public Class frmPrincipal
                 End If
 
                 'Actualizamos el progressbar
-                pbarEstado.Value = Math.Floor((i * 100) / 119)
-                pbarEstado.Text = "   " & Math.Floor((i * 100) / 119) & " %"
+                pbarEstado.Value = Math.Floor((i * 100) / ULTIMO_PARAMETRO)
+                pbarEstado.Text = "   " & Math.Floor((i * 100) / ULTIMO_PARAMETRO) & " %"
 
                 Application.DoEvents()
             Next

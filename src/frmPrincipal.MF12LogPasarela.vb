@@ -41,7 +41,8 @@ Partial Public Class frmPrincipal
             mipeticionMF12.AddDato("NULL")
             mipeticionMF12.NumParametros = 1
             ' The unit first copies its configuration into the buffer that the reads below fetch
-            ' from. This call gets a longer wait (30000) than each block read (4000).
+            ' from. This call gets a longer wait (30000) than each block read
+            ' (MAX_RETARDO_COMUNICACIONES).
             vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionMF12.ToJSONString, TipoConexion.CONEXION_GPRS, 30000)
             MiRespuesta = JSONtoRespuesta(vmStrJsonRespuesta)
             If MiRespuesta IsNot Nothing Then
@@ -90,7 +91,7 @@ Partial Public Class frmPrincipal
                 ' Reads send no data. This clears the data left over from the dump request or the
                 ' previous block.
                 mipeticionMF12.LimpiarDatos()
-                vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionMF12.ToJSONString, TipoConexion.CONEXION_GPRS, 4000)
+                vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionMF12.ToJSONString, TipoConexion.CONEXION_GPRS, MAX_RETARDO_COMUNICACIONES)
                 MiRespuesta = JSONtoRespuesta(vmStrJsonRespuesta)
                 vmErrorFormatoJSON = False
                 If MiRespuesta IsNot Nothing Then
@@ -260,7 +261,7 @@ Partial Public Class frmPrincipal
                     'incluimos los datos a escribir de la posición necesaria y del número de parámetros correcto
                     mipeticionMF12.AddDato(vmFichero(vmposicion + t))
                 Next
-                vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionMF12.ToJSONString, TipoConexion.CONEXION_GPRS, 4000)
+                vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionMF12.ToJSONString, TipoConexion.CONEXION_GPRS, MAX_RETARDO_COMUNICACIONES)
                 MiRespuesta = JSONtoRespuesta(vmStrJsonRespuesta)
                 If MiRespuesta IsNot Nothing Then 'convertimos la respuesta JSon en un objeto "MensajeRespuesta"
                     ' A block counts as written only if the reply is CORRECTO and echoes command,
@@ -413,7 +414,7 @@ Partial Public Class frmPrincipal
             mipeticionLOG.NumParametros = 15
 
             mipeticionLOG.LimpiarDatos()
-            vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionLOG.ToJSONString, Conexion, 4000)
+            vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionLOG.ToJSONString, Conexion, MAX_RETARDO_COMUNICACIONES)
             MiRespuesta = JSONtoRespuesta(vmStrJsonRespuesta)
             vmErrorFormatoJSON = False
 
@@ -530,7 +531,7 @@ Partial Public Class frmPrincipal
             'Declaramos que la trama es de tipo RESET del log
             mipeticionLOG.Comando = Comandos.RESET_LOG_MFGS
             mipeticionLOG.LimpiarDatos()
-            vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionLOG.ToJSONString, vmConexion, 4000)
+            vmStrJsonRespuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(mipeticionLOG.ToJSONString, vmConexion, MAX_RETARDO_COMUNICACIONES)
             MiRespuesta = JSONtoRespuesta(vmStrJsonRespuesta)
 
             If MiRespuesta IsNot Nothing Then

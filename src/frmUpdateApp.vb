@@ -6,7 +6,7 @@ Public Class frmUpdateApp
     Private Sub btnComprobarActualizaciones_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnComprobarActualizaciones.Click
         Try
             Dim changes As String
-            changes = BuscarActualizaciones(URI, "WELDETOR05", 3, 4, 0)
+            changes = BuscarActualizaciones(URI, frmPrincipal.NomApp, frmPrincipal.Version, frmPrincipal.Version_menor, frmPrincipal.Version_revision)
             If changes.Length > 0 Then
                 If MsgBox("¿Desea descargar la actualización con los siguientes cambios?" & vbCrLf & changes, MsgBoxStyle.YesNo, "Confirmar") = MsgBoxResult.Yes Then
                     sfdGuardarDescarga.CheckPathExists = True
