@@ -184,10 +184,10 @@ Err_comm:
             i = InStr(Trama, "{")
 
             'buscar :
-            Dim tmp As Integer = InStrRev(Trama, ":")
+            Dim finchk As Integer = InStrRev(Trama, ":")
 
 
-            For Loops As Integer = i To tmp
+            For Loops As Integer = i To finchk
                 chk = chk Xor Asc(Mid(Trama, Loops, 1))
             Next
 

@@ -29,7 +29,7 @@ Partial Public Class frmPrincipal
     Private WithEvents lblEstadoConexion As DevComponents.DotNetBar.LabelX
 
 
-    Private Sub frmPrinciapl_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrincipal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'Propiedades generales de la ventana
         Me.BackColor = Color.FromArgb(194, 217, 247)
 

@@ -463,7 +463,7 @@ Partial Public Class frmPrincipal
                     ReDim Preserve NamesFiles(pos)
 
                     FoundFile = IO.Path.GetFileNameWithoutExtension(FoundFile)
-                    FoundFile = FoundFile.Substring(FoundFile.LastIndexOf("\") + 1).ToString
+                    FoundFile = FoundFile.Substring(FoundFile.LastIndexOf("\") + 1)
 
                     NamesFiles(pos) = FoundFile
                     pos = pos + 1
@@ -473,7 +473,7 @@ Partial Public Class frmPrincipal
                     ReDim Preserve NamesFiles(pos)
 
                     FoundFile = IO.Path.GetFileNameWithoutExtension(FoundFile)
-                    FoundFile = FoundFile.Substring(FoundFile.LastIndexOf("\") + 1).ToString
+                    FoundFile = FoundFile.Substring(FoundFile.LastIndexOf("\") + 1)
                     NamesFiles(pos) = FoundFile
                     pos = pos + 1
                 Next

@@ -161,10 +161,10 @@ Partial Public Class frmPrincipal
 
     Private Sub SuperValidator1_CustomValidatorValidateValue(sender As Object, e As DevComponents.DotNetBar.Validator.ValidateValueEventArgs) Handles SuperValidator1.CustomValidatorValidateValue
         Try
-            Dim ctrlZonaHoraria As DevComponents.DotNetBar.Controls.TokenEditor = CType(e.ControlToValidate, DevComponents.DotNetBar.Controls.TokenEditor)
+            Dim tkeDestinatarios As DevComponents.DotNetBar.Controls.TokenEditor = CType(e.ControlToValidate, DevComponents.DotNetBar.Controls.TokenEditor)
 
             ' Up to five selected tokens are valid. A sixth makes the value invalid.
-            If ctrlZonaHoraria.SelectedTokens.Count > 5 Then
+            If tkeDestinatarios.SelectedTokens.Count > 5 Then
                 e.IsValid = False
             Else
                 e.IsValid = True

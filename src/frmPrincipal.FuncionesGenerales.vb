@@ -147,11 +147,7 @@ Partial Public Class frmPrincipal
         ' A failing assignment on one control moves on to the next statement, so the rest of the
         ' panel is still cleared. The ele.text and ele.value calls are late-bound on Object.
         On Error Resume Next
-        Dim objects As IEnumerator = _
-        tab.Controls.GetEnumerator()
-        Do While objects.MoveNext = True
-            Dim ele As Object
-            ele = objects.Current
+        For Each ele As Object In tab.Controls
             ' These are separate Ifs, not ElseIf, so every control is tested against each type.
             If TypeOf ele Is DevComponents.DotNetBar.Controls.TextBoxX Then
                 ele.text = ""
@@ -185,25 +181,15 @@ Partial Public Class frmPrincipal
                 BorrarSuperPanel(CType(ele, DevComponents.DotNetBar.Controls.GroupPanel))
             End If
 
-        Loop
-
-        ' The enumerator is disposed only when it implements IDisposable.
-        If TypeOf objects Is System.IDisposable Then
-            TryCast(objects, System.IDisposable).Dispose()
-
-        End If
+        Next
     End Sub
 
     Private Sub BorrarSuperPanel(ByVal panel As DevComponents.DotNetBar.Controls.GroupPanel)
         On Error Resume Next
-        Dim objects As IEnumerator = _
-        panel.Controls.GetEnumerator()
         ' pnlEmail is left out on purpose, so its controls keep their values when the form is
         ' cleared.
         If panel.Name = "pnlEmail" Then Exit Sub
-        Do While objects.MoveNext = True
-            Dim ele As Object
-            ele = objects.Current
+        For Each ele As Object In panel.Controls
             If TypeOf ele Is DevComponents.DotNetBar.Controls.TextBoxX Then
                 ele.text = ""
             End If
@@ -228,12 +214,7 @@ Partial Public Class frmPrincipal
                     .Tokens.Clear()
                 End With
             End If
-        Loop
-
-        If TypeOf objects Is System.IDisposable Then
-            TryCast(objects, System.IDisposable).Dispose()
-
-        End If
+        Next
     End Sub
 
     ''' <summary>
@@ -254,13 +235,9 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Function RellenarTokenEditorDestinatarios(ByVal Destinatario As String) As Boolean
         Try
-            Dim objects As IEnumerator
-            Dim y As Object
-            Dim tokenEditor As New DevComponents.DotNetBar.Controls.TokenEditor
+            Dim tokenEditor As DevComponents.DotNetBar.Controls.TokenEditor
             Dim bExiste As Boolean
-            objects = Me.grpAlarmas.Controls.GetEnumerator
-            While objects.MoveNext
-                y = objects.Current
+            For Each y As Object In Me.grpAlarmas.Controls
                 ' Reset for every control, so a match in one editor does not stop the recipient
                 ' being added to the next editor.
                 bExiste = False
@@ -276,12 +253,10 @@ Partial Public Class frmPrincipal
                     Next
                     If bExiste = False Then tokenEditor.Tokens.Add(New DevComponents.DotNetBar.Controls.EditToken(Destinatario, Destinatario))
                 End If
-            End While
+            Next
 
             ' The same pass is repeated for the message recipients' editors.
-            objects = Me.grpMensajes.Controls.GetEnumerator
-            While objects.MoveNext
-                y = objects.Current
+            For Each y As Object In Me.grpMensajes.Controls
                 bExiste = False
                 If TypeOf y Is DevComponents.DotNetBar.Controls.TokenEditor Then
                     tokenEditor = CType(y, DevComponents.DotNetBar.Controls.TokenEditor)
@@ -293,7 +268,7 @@ Partial Public Class frmPrincipal
                     Next
                     If bExiste = False Then tokenEditor.Tokens.Add(New DevComponents.DotNetBar.Controls.EditToken(Destinatario, Destinatario))
                 End If
-            End While
+            Next
             Return True
         Catch ex As Exception
             Return False

@@ -14,14 +14,9 @@ Partial Public Class frmPrincipal
     'Convierte una cadena JSON en la respectiva estructura de datos de petición
     Public Function JSONtoPeticion(ByVal jsonstring As String) As MensajePeticion
         Try
-            Dim Objeto As New MensajePeticion
-            Dim ObjetoAuxiliar As MensajePeticion
-
             ' Any deserialization failure returns Nothing instead of throwing, so callers must
             ' check for Nothing.
-            ObjetoAuxiliar = JsonConvert.DeserializeObject(Of MensajePeticion)(jsonstring)
-
-            Return ObjetoAuxiliar
+            Return JsonConvert.DeserializeObject(Of MensajePeticion)(jsonstring)
 
         Catch ex As Exception
             Return Nothing
@@ -31,11 +26,8 @@ Partial Public Class frmPrincipal
     'Serializa una estructura de datos a una cadena JSON
     Public Function PeticiontoJSON(ByVal peticion As MensajePeticion) As String
         Try
-            Dim cadena As String
             ' A serialization failure returns an empty string, not an exception.
-            cadena = JsonConvert.SerializeObject(peticion)
-
-            Return cadena
+            Return JsonConvert.SerializeObject(peticion)
 
         Catch ex As Exception
             Return ""
@@ -47,12 +39,7 @@ Partial Public Class frmPrincipal
             ' An empty reply, a null reply (its Length throws) or malformed JSON all return
             ' Nothing. The callers count that as a failed block.
             If jsonstring.Length = 0 Then Return Nothing
-            Dim Objeto As New MensajeRespuesta
-            Dim ObjetoAuxiliar As MensajeRespuesta
-
-            ObjetoAuxiliar = JsonConvert.DeserializeObject(Of MensajeRespuesta)(jsonstring)
-
-            Return ObjetoAuxiliar
+            Return JsonConvert.DeserializeObject(Of MensajeRespuesta)(jsonstring)
         Catch ex As Exception
             Console.WriteLine("Error de serialización:" & ex.Message)
             Return Nothing
@@ -62,9 +49,7 @@ Partial Public Class frmPrincipal
     'Serializa una estructura de datos a una cadena JSON
     Public Function RespuestatoJSON(ByVal respuesta As MensajeRespuesta) As String
         Try
-            Dim cadena As String
-            cadena = JsonConvert.SerializeObject(respuesta)
-            Return cadena
+            Return JsonConvert.SerializeObject(respuesta)
         Catch ex As Exception
             Return ""
         End Try
@@ -72,7 +57,7 @@ Partial Public Class frmPrincipal
     '------------------------------------------------------------------------------------------
     'Toma una lista seleccionada en un token editor (objeto token editor) y devuelve una cadena
     'de 10 caracteres conteniendo los códigos de los destinatarios de las alarmas
-    Private Function ObtenerDestiantariosAlarma(ByVal tokeneditor As TokenEditor) As String
+    Private Function ObtenerDestinatariosAlarma(ByVal tokeneditor As TokenEditor) As String
         Dim i As Int16
         Dim TextoSeleccionado As String
         Dim Cadena As String
@@ -135,7 +120,7 @@ Partial Public Class frmPrincipal
             indice = -1
 
             ' The string is read in two-character pairs starting at position 1, matching the
-            ' layout built by ObtenerDestiantariosAlarma.
+            ' layout built by ObtenerDestinatariosAlarma.
             For i = 1 To Destinatarios.Length Step 2
                 cadena = Mid$(Destinatarios, i, 2)
 
@@ -249,7 +234,7 @@ Partial Public Class frmPrincipal
             numerrores = 0
 
             Dim Peticion As New MensajePeticion
-            Dim Respuesta2 As New MensajeRespuesta
+            Dim MiRespuesta As New MensajeRespuesta
 
             'Establecemos el botón de "Cancelar"
             HabilitarBotones(False)
@@ -294,11 +279,11 @@ Partial Public Class frmPrincipal
                 ' next block is built.
                 respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, conexion, MAX_RETARDO_COMUNICACIONES)
 
-                Respuesta2 = JSONtoRespuesta(respuesta)
-                If Respuesta2 IsNot Nothing Then
+                MiRespuesta = JSONtoRespuesta(respuesta)
+                If MiRespuesta IsNot Nothing Then
                     ' The error count is in parameters, not blocks: a rejected or unreadable reply
                     ' adds the whole block size.
-                    If Respuesta2.Resultado <> Resultados.CORRECTO Then numerrores = numerrores + Peticion.NumParametros
+                    If MiRespuesta.Resultado <> Resultados.CORRECTO Then numerrores = numerrores + Peticion.NumParametros
                 Else
                     numerrores = numerrores + Peticion.NumParametros
                 End If
@@ -363,7 +348,7 @@ Partial Public Class frmPrincipal
             numerrores = 0
 
             Dim Peticion As New MensajePeticion
-            Dim Respuesta2 As New MensajeRespuesta
+            Dim MiRespuesta As New MensajeRespuesta
 
             If Conexion = TipoConexion.CONEXION_SERIAL Then
                 If ConectarCom() = False Then
@@ -409,18 +394,18 @@ Partial Public Class frmPrincipal
 
                 respuesta = ModComunicaciones.EnviarTramaJson_esperarRespuesta(Peticion.ToJSONString, Conexion, MAX_RETARDO_COMUNICACIONES)
 
-                Respuesta2 = JSONtoRespuesta(respuesta)
-                If Respuesta2 IsNot Nothing Then
-                    If Respuesta2.Resultado = Resultados.CORRECTO Then
+                MiRespuesta = JSONtoRespuesta(respuesta)
+                If MiRespuesta IsNot Nothing Then
+                    If MiRespuesta.Resultado = Resultados.CORRECTO Then
                         ' A block is accepted only if the reply echoes the command, start position
                         ' and count of the request, so a late reply to an earlier block cannot be
                         ' stored in the wrong slots.
-                        If Respuesta2.Comando = Peticion.Comando And _
-                            Respuesta2.PosicionInicio = Peticion.PosicionInicio And _
-                            Respuesta2.NumParametros = Peticion.NumParametros Then
+                        If MiRespuesta.Comando = Peticion.Comando And _
+                            MiRespuesta.PosicionInicio = Peticion.PosicionInicio And _
+                            MiRespuesta.NumParametros = Peticion.NumParametros Then
                             'Añadimos los datos a la colección
                             For j As Integer = 0 To Peticion.NumParametros - 1
-                                listadatos.Add(Respuesta2.Datos(j))
+                                listadatos.Add(MiRespuesta.Datos(j))
                             Next
                         Else
                             numerrores = numerrores + Peticion.NumParametros

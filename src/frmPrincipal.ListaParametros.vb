@@ -70,7 +70,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeRoturaCadenaActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeRoturaCadenaINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatariosRoturaCadena))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatariosRoturaCadena))
             ' The two channel flags form a two-character string, CC1 first: CC1 on and CC2 off
             ' gives "10".
             If chkRoturaCadenaCC1.CheckState = CheckState.Checked Then
@@ -87,7 +87,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeBateriabajaActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeBateriabajaINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioBateriaBaja))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioBateriaBaja))
             If chkBateriaBajaCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -102,7 +102,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeLuzApagadaActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeLuzApagadaINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioLuzApagada))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioLuzApagada))
             If chkLuzApagadaCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -117,7 +117,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeIntensidadCoronaActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeIntensidadCoronaINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioIntensidadCorona))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioIntensidadCorona))
             If chkIntensidadCoronaCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -132,7 +132,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeFalloDestelladorActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeFalloDestelladorINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioFalloDestellador))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioFalloDestellador))
             If chkFalloDestelladorCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -147,7 +147,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeDestelloErroneoActivo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeDestelloErroneoINActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioDestelloErroneo))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioDestelloErroneo))
             If chkDestelloErroneoCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -162,7 +162,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeExterna1Activo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeExterna1INActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioExterna1))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioExterna1))
             If chkExterna1CC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -177,7 +177,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeExterna2Activo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeExterna2INActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioExterna2))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioExterna2))
             If chkExterna2CC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -192,7 +192,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeExterna3Activo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeExterna3INActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioExterna3))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioExterna3))
             If chkExterna3CC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -207,7 +207,7 @@ Partial Public Class frmPrincipal
 
             Lista.Add(PaddingString(txtMensajeExterna4Activo.Text, " ", 28))
             Lista.Add(PaddingString(txtMensajeExterna4INActivo.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioExterna4))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioExterna4))
             If chkExterna4CC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -223,7 +223,7 @@ Partial Public Class frmPrincipal
             ' The day/night transitions have a single message, so this group has three entries
             ' instead of the four used by the other alarms.
             Lista.Add(PaddingString(txtMensajepasoNocheDia.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioAlarmaNocheDia))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioAlarmaNocheDia))
             If chkNocheDiaCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else
@@ -237,7 +237,7 @@ Partial Public Class frmPrincipal
             Lista.Add(valor)
 
             Lista.Add(PaddingString(txtMensajepasoDiaNoche.Text, " ", 28))
-            Lista.Add(ObtenerDestiantariosAlarma(tkeDestinatarioAlarmaDiaNoche))
+            Lista.Add(ObtenerDestinatariosAlarma(tkeDestinatarioAlarmaDiaNoche))
             If chkDiaNocheCC1.CheckState = CheckState.Checked Then
                 valor = "1"
             Else

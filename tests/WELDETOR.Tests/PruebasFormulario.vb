@@ -54,7 +54,7 @@ Public Class PruebasFormulario
     End Function
 
     Private Shared Function Codificar(tke As DevComponents.DotNetBar.Controls.TokenEditor) As String
-        Return Programa.Ui(Function() CStr(Programa.Llamar("ObtenerDestiantariosAlarma", tke)))
+        Return Programa.Ui(Function() CStr(Programa.Llamar("ObtenerDestinatariosAlarma", tke)))
     End Function
 
     Private Shared Function Decodificar(codigos As String, tke As DevComponents.DotNetBar.Controls.TokenEditor) As String()
@@ -94,7 +94,7 @@ Public Class PruebasFormulario
         Dim entradas As Integer() = Programa.Ui(Function() combos.Select(Function(c) Programa.Ctl(Of ComboBox)(c).Items.Count).ToArray())
         Try
             ' Se vuelve a leer la carpeta lang\ como al arrancar, y el usuario elige el nuevo idioma.
-            Programa.Ui(Sub() Programa.Llamar("frmPrinciapl_Load", Programa.Form, EventArgs.Empty))
+            Programa.Ui(Sub() Programa.Llamar("frmPrincipal_Load", Programa.Form, EventArgs.Empty))
             Programa.Ui(Sub() Programa.Ctl(Of ComboBox)("cmbIdioma").SelectedItem = "prueba")
             Assert.Equal("DESTINATARIOS (prueba)", Programa.Ui(Function() Programa.Ctl(Of Control)("groupPanel2").Text))
             Ajustes().Reload()
