@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 4: Leer y Escribir dispositivo, Cancelar, el log y los errores por la línea serie, contra el
+''' Leer y Escribir dispositivo, Cancelar, el log y los errores por la línea serie, contra el
 ''' stand-in de la estación en un par pty hecho con socat (tests/run.sh carga lineapty.so para que
 ''' SerialPort lo abra), y las reglas en que se apoyan: el checksum de las tramas, el reparto en
 ''' bloques y una respuesta que trae otra posición.
