@@ -2,7 +2,7 @@
 # Compila todo (programa, stand-ins y pruebas) y ejecuta las pruebas bajo Mono (Xvfb si no hay DISPLAY).
 set -euo pipefail
 cd "$(dirname "$0")/.."
-if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"; fi
+if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -e /dev/stderr -s "-screen 0 1280x1024x24" bash "$0" "$@"; fi
 dotnet build -v q -nologo WELDETOR.sln
 bash stubs/Smtp/setup-smtp.sh >/dev/null
 gcc -shared -fPIC -o stubs/LineaSerie/lineapty.so stubs/LineaSerie/lineapty.c -ldl
